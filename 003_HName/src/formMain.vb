@@ -4,13 +4,20 @@ Public Class formMain
         ' Buffer length sets how many bytes FileGet reads; offsets are 1-based.
         Dim fileMapName As String = New String(" ", 31)
         Dim fileMapNameMax As String = New String(" ", 8)
+        ' Binary mode would create a missing file, so a missing path is refused first.
+        If Not IO.File.Exists(txtFilePath.Text) Then
+            MsgBox("Error:" & vbCrLf & "Map Not Found (" & txtFilePath.Text & ")", MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
+        End If
         FileOpen(1, txtFilePath.Text, OpenMode.Binary)
-        FileGet(1, fileMapName, 24668344)
-        FileGet(1, fileMapNameMax, 470)
-        txtAssassinate.Text = fileMapName
-        statusLblMapName.Text = fileMapNameMax
-
-        FileClose(1)
+        Try
+            FileGet(1, fileMapName, 24668344)
+            FileGet(1, fileMapNameMax, 470)
+            txtAssassinate.Text = fileMapName
+            statusLblMapName.Text = fileMapNameMax
+        Finally
+            FileClose(1)
+        End Try
 
         statusLblMapFilePath.Text = txtFilePath.Text
 
@@ -34,8 +41,11 @@ Public Class formMain
                 FileOpen(1, statusLblMapFilePath.Text, OpenMode.Binary)
                 ' Binary FilePut writes only the string's characters, so exactly 31 keeps the
                 ' write inside the message slot.
-                FilePut(1, txtAssassinate.Text, 24668344)
-                FileClose(1)
+                Try
+                    FilePut(1, txtAssassinate.Text, 24668344)
+                Finally
+                    FileClose(1)
+                End Try
 
                 MsgBox("Map Saved (" & statusLblMapFilePath.Text & ")", MsgBoxStyle.Information, "Map Saved")
 
@@ -47,7 +57,7 @@ Public Class formMain
 
         Else
 
-            MsgBox("Error:" & vbCrLf & "Unable To Save Map" & vbCrLf & vbCrLf & "Reason:" & vbCrLf & "Unknown Map Name (" & Mid(statusLblMapName.Text, 1, 8) & ")" & vbCrLf & "OR" & vbCrLf & "Expected map (..." & Mid(txtFilePath.Text, txtFilePath.Text.Length - 14, 15) & ") is not (..." & Mid(txtFilePath.Text, txtFilePath.Text.Length - 14, 15) & ")")
+            MsgBox("Error:" & vbCrLf & "Unable To Save Map" & vbCrLf & vbCrLf & "Reason:" & vbCrLf & "Unknown Map Name (" & Mid(statusLblMapName.Text, 1, 8) & ")" & vbCrLf & "OR" & vbCrLf & "Expected map (..." & Strings.Right(txtFilePath.Text, 15) & ") is not (..." & Strings.Right(txtFilePath.Text, 15) & ")")
 
         End If
 

@@ -49,6 +49,18 @@ Public Class MapTests
     End Sub
 
     <Fact>
+    Public Sub OpenMapRefusesAMissingFile()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".map")
+        Using form As New H_Name.formMain()
+            form.Show()
+            form.txtFilePath.Text = path
+            Assert.Equal({"Error"}, ClickAndCloseMessages(form, form.btnOpen))
+            Assert.Equal("(No Map)", form.statusLblMapName.Text)
+        End Using
+        Assert.False(File.Exists(path))
+    End Sub
+
+    <Fact>
     Public Sub SaveMapWritesOnlyTheMessage()
         Dim path As String = MakeMap("deltatap", "You assassinated the test map!!")
         Dim expected As Byte() = File.ReadAllBytes(path)
@@ -68,13 +80,15 @@ Public Class MapTests
     <InlineData("no map opened", "Error")>
     <InlineData("wrong length", "Error: Unable To Save The Map")>
     <InlineData("other map", "HName")>
+    <InlineData("other map, short path", "HName")>
     Public Sub SaveMapRefusesAndLeavesTheFile(refusal As String, caption As String)
-        Dim path As String = MakeMap(If(refusal = "other map", "othermap", "deltatap"), "You assassinated the test map!!")
+        Dim path As String = MakeMap(If(refusal.StartsWith("other map"), "othermap", "deltatap"), "You assassinated the test map!!")
         Dim original As Byte() = File.ReadAllBytes(path)
         Using form As New H_Name.formMain()
             form.Show()
             form.txtFilePath.Text = path
             If refusal <> "no map opened" Then form.btnOpen.PerformClick()
+            If refusal = "other map, short path" Then form.txtFilePath.Text = "o.map"
             form.txtAssassinate.Text = If(refusal = "wrong length", "Too short a message", "Killed by the saved test messag")
             Assert.Equal({caption}, ClickAndCloseMessages(form, form.btnSave))
         End Using
