@@ -1,6 +1,6 @@
 Public Class formMain
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
+    Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         ' Buffer length sets how many bytes FileGet reads; offsets are 1-based.
         Dim fileMapName As String = New String(" ", 31)
         Dim fileMapNameMax As String = New String(" ", 8)
