@@ -2,8 +2,8 @@ Public Class formMain
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         ' Buffer length sets how many bytes FileGet reads; offsets are 1-based.
-        Dim fileMapName As String = New String(" ", 31)
-        Dim fileMapNameMax As String = New String(" ", 8)
+        Dim fileAssassinate As String = New String(" ", 31)
+        Dim fileMapName As String = New String(" ", 8)
         ' Binary mode would create a missing file, so a missing path is refused first.
         If Not IO.File.Exists(txtFilePath.Text) Then
             MsgBox("Error:" & vbCrLf & "Map Not Found (" & txtFilePath.Text & ")", MsgBoxStyle.Exclamation, "Error")
@@ -11,10 +11,10 @@ Public Class formMain
         End If
         FileOpen(1, txtFilePath.Text, OpenMode.Binary)
         Try
-            FileGet(1, fileMapName, 24668344)
-            FileGet(1, fileMapNameMax, 470)
-            txtAssassinate.Text = fileMapName
-            statusLblMapName.Text = fileMapNameMax
+            FileGet(1, fileAssassinate, 24668344)
+            FileGet(1, fileMapName, 470)
+            txtAssassinate.Text = fileAssassinate
+            statusLblMapName.Text = fileMapName
         Finally
             FileClose(1)
         End Try
