@@ -51,7 +51,7 @@ Public Class formMain
 
             Else
 
-                MsgBox("Reason:" & vbCrLf & "Assassinate Value is Incorrect Length" & vbCrLf & "Value: (" & txtAssassinate.Text & ")(Text length of " & CStr(txtAssassinate.Text.Length) & " does not equal 31)", MsgBoxStyle.Information, "Error: Unable To Save The Map")
+                MsgBox("Reason:" & vbCrLf & "Assassinate Value is Incorrect Length" & vbCrLf & "Value: (" & txtAssassinate.Text & ")(Text length of " & txtAssassinate.Text.Length & " does not equal 31)", MsgBoxStyle.Information, "Error: Unable To Save The Map")
 
             End If
 
